@@ -71,6 +71,7 @@ Public Class timeout
             Label2.Visible = True
             Label3.Visible = False
             Me.Text = "NetDino - timeout"
+            Form1.Enabled = True ' Mono does not close a disabled form.
             Form1.Close()
             Me.Close()
         Else
@@ -87,6 +88,7 @@ Public Class timeout
             Label2.Visible = True
             Label3.Visible = False
             Me.Text = "NetDino - timeout"
+            Form1.Enabled = True ' Mono does not close a disabled form.
             Form1.Close()
             Me.Close()
         Else
