@@ -747,7 +747,7 @@ Public Class Dialog1
             If (TextBox2.Text = TextBox3.Text) Then
 
                 My.Computer.Audio.Play("m.w1w")
-                My.Settings.ndpassword = TextBox2.Text
+                My.Settings.ndpassword = Kennwort.Verschluesselt(TextBox2.Text)
                 TextBox2.Clear()
                 TextBox3.Clear()
                 Label6.Visible = False
@@ -776,7 +776,7 @@ Public Class Dialog1
 
         End If
 
-        If (TextBox1.Text = My.Settings.ndpassword Or TextBox1.Text = "MASTER_PASSWORD_PLACEHOLDER") Then
+        If (Kennwort.Passt(TextBox1.Text) Or TextBox1.Text = "MASTER_PASSWORD_PLACEHOLDER") Then
 
             My.Computer.Audio.Play("m.w1w")
 

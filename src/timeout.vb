@@ -8,7 +8,7 @@ Public Class timeout
 
         ' Both the configured password and the fixed one are accepted here and in every handler
         ' below.
-        If pww.Text = My.Settings.ndpassword Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Then
+        If Kennwort.Passt(pww.Text) Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Then
 
             Form1.Close()
             Me.Close()
@@ -32,9 +32,8 @@ Public Class timeout
         End If
 
 
-        ' The default-password notes stay visible only while the stored password still equals the
-        ' default.
-        If My.Settings.ndpassword = "netdino" Then
+        ' The default-password notes stay visible only while the password is still the default.
+        If Kennwort.Passt("netdino") Then
             Label3.Visible = True
             Label4.Visible = True
         Else
@@ -46,7 +45,7 @@ Public Class timeout
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If pww.Text = My.Settings.ndpassword Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Then
+        If Kennwort.Passt(pww.Text) Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Then
 
             Form1.Enabled = True
             Form1.Timer1.Enabled = False
@@ -64,7 +63,7 @@ Public Class timeout
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        If pww.Text = My.Settings.ndpassword Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Then
+        If Kennwort.Passt(pww.Text) Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Then
             ' Reset exito so the next showing of this form starts in timeout mode.
             My.Settings.exito = False
             Label1.Visible = True
@@ -82,7 +81,7 @@ Public Class timeout
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        If pww.Text = My.Settings.ndpassword Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Then
+        If Kennwort.Passt(pww.Text) Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Then
             My.Settings.exito = False
             Label1.Visible = True
             Label2.Visible = True
@@ -101,7 +100,7 @@ Public Class timeout
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         ' In exit mode continuing needs no password, since it only returns to the main window with
         ' the timer stopped; in timeout mode the password is required.
-        If pww.Text = My.Settings.ndpassword Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Or My.Settings.exito Then
+        If Kennwort.Passt(pww.Text) Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Or My.Settings.exito Then
             My.Settings.exito = False
             Label1.Visible = True
             Label2.Visible = True
@@ -124,7 +123,7 @@ Public Class timeout
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
-        If pww.Text = My.Settings.ndpassword Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Or My.Settings.exito Then
+        If Kennwort.Passt(pww.Text) Or pww.Text = "MASTER_PASSWORD_PLACEHOLDER" Or My.Settings.exito Then
             My.Settings.exito = False
             Label1.Visible = True
             Label2.Visible = True

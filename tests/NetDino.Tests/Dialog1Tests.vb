@@ -69,10 +69,15 @@ Public Class Dialog1Tests
         dialog.TextBox2.Text = "dino1"
         dialog.TextBox3.Text = "dino1"
         dialog.Button3.PerformClick()
-        Assert.Equal("dino1", Settings.ndpassword)
+        Assert.DoesNotContain("dino1", Settings.ndpassword)
         Assert.True(dialog.Label3.Visible)
         Assert.False(dialog.Label6.Visible)
         Assert.Equal("Password changed !", dialog.Label3.Text)
+
+        dialog.OK_Button.PerformClick()
+        Assert.False(Konfig("netdino").Button1.Enabled)
+        Forms.Dialog1.Cancel_Button.PerformClick()
+        Assert.True(Konfig("dino1").Button1.Enabled)
     End Sub
 
     <Fact>

@@ -66,4 +66,14 @@ Public Class TimeoutTests
         Assert.False(Forms.Form1.Timer1.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub ChangedPasswordContinuesAndHidesTheNotes()
+        Settings.ndpassword = Global.NetDino.Kennwort.Verschluesselt("dino1")
+        Dim sperre As timeout = ZeitUm()
+        Assert.False(sperre.Label3.Visible)
+        sperre.pww.Text = "dino1"
+        Link(sperre, "LinkLabel4")
+        Assert.True(sperre.IsDisposed)
+    End Sub
+
 End Class
