@@ -526,7 +526,6 @@ Partial Class Dialog1
         '
         'Button1
         '
-        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Button1.Location = New System.Drawing.Point(15, 99)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(136, 24)
