@@ -862,11 +862,11 @@ Public Class Dialog1
 
       
         Dim file As System.IO.FileInfo
-        Dim bitmapsize As Long
+        Dim dateigroesse As Long
 
         file = My.Computer.FileSystem.GetFileInfo(FileIO.SpecialDirectories.MyDocuments & "\NetDino\protocol.txt")
-        bitmapsize = file.Length
-        If bitmapsize > 26500000 Then
+        dateigroesse = file.Length
+        If dateigroesse > 26500000 Then
 
             Label7.Visible = True
         Else
