@@ -6,10 +6,12 @@
 Friend Module Kennwort
 
     Private Const Kennung As String = "pbkdf2:"
+    Private Const Runden As Integer = 10000 ' iterations of the derivation
+    Private Const Laenge As Integer = 32 ' bytes of the stored hash
 
     Friend Function Verschluesselt(ByVal passwort As String) As String
-        Using ableitung As New Security.Cryptography.Rfc2898DeriveBytes(passwort, 16, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
-            Return Kennung & Convert.ToBase64String(ableitung.Salt) & ":" & Convert.ToBase64String(ableitung.GetBytes(32))
+        Using ableitung As New Security.Cryptography.Rfc2898DeriveBytes(passwort, 16, Runden, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Kennung & Convert.ToBase64String(ableitung.Salt) & ":" & Convert.ToBase64String(ableitung.GetBytes(Laenge))
         End Using
     End Function
 
@@ -17,8 +19,8 @@ Friend Module Kennwort
         Dim gespeichert As String = My.Settings.ndpassword
         If Not gespeichert.StartsWith(Kennung) Then Return eingabe = gespeichert
         Dim teile() As String = gespeichert.Split(":"c)
-        Using ableitung As New Security.Cryptography.Rfc2898DeriveBytes(eingabe, Convert.FromBase64String(teile(1)), 10000, Security.Cryptography.HashAlgorithmName.SHA256)
-            Return Convert.ToBase64String(ableitung.GetBytes(32)) = teile(2)
+        Using ableitung As New Security.Cryptography.Rfc2898DeriveBytes(eingabe, Convert.FromBase64String(teile(1)), Runden, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(ableitung.GetBytes(Laenge)) = teile(2)
         End Using
     End Function
 
